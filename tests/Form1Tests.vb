@@ -15,6 +15,21 @@ Public Class Form1Tests
                 form.Controls("txtDiscount").Text = "10"
                 CType(form.Controls("Button1"), Button).PerformClick()
                 Assert.Equal("$98.00", form.Controls("lblTotal").Text)
+
+                'A cleared box is reported in a message box, which is closed here, and Total stays.
+                Dim report As String = Nothing
+                Using closer As New Windows.Forms.Timer() With {.Interval = 100}
+                    AddHandler closer.Tick,
+                        Sub()
+                            Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot form)
+                            If box IsNot Nothing Then report = box.Text : box.Close()
+                        End Sub
+                    closer.Start()
+                    form.Controls("txtTax").Text = ""
+                    CType(form.Controls("Button1"), Button).PerformClick()
+                End Using
+                Assert.Equal("Tax Calculator v1.0", report)
+                Assert.Equal("$98.00", form.Controls("lblTotal").Text)
             End Using
         Finally
             Thread.CurrentThread.CurrentCulture = culture
